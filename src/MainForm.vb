@@ -81,7 +81,7 @@ Public Partial Class MainForm
 		Me.Show()
 	End Sub
 	
-	Private Sub notifyIcon_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+	Private Sub notifyIcon_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles notifyIcon.DoubleClick
 		Me.Show()
 	End Sub
 	

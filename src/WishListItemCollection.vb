@@ -1,0 +1,3 @@
+Public Class WishListItemCollection
+	Inherits BindingList(Of WishListItem)
+End Class
