@@ -28,6 +28,18 @@ Public Partial Class MainForm
 		' grid and text box edits change _list.
 		bindingSource.DataSource = _list.Items
 		notifyIcon.Text = Application.ProductName
+		' Mono's Binding constructor drops formattingEnabled; with it set, a Price that is not a
+		' number is refused and reported to priceBinding_BindingComplete.
+		Dim kPriceBinding = priceTextBox.DataBindings("Text")
+		kPriceBinding.FormattingEnabled = True
+		AddHandler kPriceBinding.BindingComplete, AddressOf priceBinding_BindingComplete
+	End Sub
+	
+	' Puts the gift's price back in place of a refused Price.
+	Private Sub priceBinding_BindingComplete(ByVal sender As Object, ByVal e As BindingCompleteEventArgs)
+		If e.BindingCompleteState <> BindingCompleteState.Success Then
+			e.Binding.ReadValue()
+		End If
 	End Sub
 	
 	Private Sub deleteButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles deleteButton.Click
@@ -38,12 +50,20 @@ Public Partial Class MainForm
 		bindingSource.Add(New WishListItem())
 		' Makes the new item current so the detail text boxes edit it.
 		bindingSource.MoveLast()
+		' Mono's grid does not select the first row added to an empty list by itself.
+		dataGridView.CurrentCell = dataGridView.Rows(bindingSource.Position).Cells(0)
 		nameTextBox.Focus()
 	End Sub
 	
 	Private Sub goButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles goButton.Click
 		Try
-			Process.Start(urlTextBox.Text.Trim())
+			If Environment.OSVersion.Platform = PlatformID.Unix Then
+				' Debian's Mono does not hand a URL on to the desktop itself; New Uri refuses a bad
+				' or empty one.
+				Process.Start("xdg-open", """" & New Uri(urlTextBox.Text.Trim()).AbsoluteUri & """")
+			Else
+				Process.Start(urlTextBox.Text.Trim())
+			End If
 		Catch ex As Exception
 			MessageBox.Show("An exception occurred while trying to launch the URL:" & vbLf & vbLf & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 		End Try
@@ -75,6 +95,8 @@ Public Partial Class MainForm
 		' The list is saved only here, so edits persist only when a close goes through.
 		My.Settings.ListXml = _list.ToXml()
 		My.Settings.Save()
+		' Once the balloon tip has shown, Mono hangs at exit if the tray icon is left to its finalizer.
+		notifyIcon.Dispose()
 	End Sub
 	
 	Private Sub showWishListMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles showWishListMenuItem.Click
