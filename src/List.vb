@@ -17,7 +17,7 @@ Public Class List
 		Dim kText = New StringWriter()
 		For Each kItem In Items
 			kText.WriteLine(kItem.Name)
-			kText.WriteLine("Price: " & kItem.Price.ToString("C"))
+			kText.WriteLine("Price: " & kItem.Price.ToString("0.00"))
 			kText.WriteLine("URL: " & kItem.Url)
 			kText.WriteLine("Description: " & kItem.Description)
 			kText.WriteLine()

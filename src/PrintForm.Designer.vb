@@ -73,7 +73,7 @@ Partial Class PrintForm
 		Me.Controls.Add(Me.closeButton)
 		Me.Name = "PrintForm"
 		Me.ShowInTaskbar = False
-		Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+		Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
 		Me.Text = "Print List"
 		Me.ResumeLayout(False)
 	End Sub

@@ -20,6 +20,8 @@ Public Partial Class PrintForm
 	Private Sub printDocument_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles printDocument.PrintPage
 		Dim kBounds As RectangleF = e.MarginBounds
 		Dim kTop = kBounds.Top
+		' Without NoClip, libgdiplus draws no text in a rectangle on a printer's page.
+		Dim kFormat = New StringFormat(StringFormatFlags.NoClip)
 		While _nextLine < _lines.Length
 			' A line longer than the page is wrapped; a page takes lines while they fit, but at
 			' least one, so that a line taller than the page cannot hold up the printout.
@@ -27,7 +29,7 @@ Public Partial Class PrintForm
 			If kTop + kHeight > kBounds.Bottom AndAlso kTop > kBounds.Top Then
 				Exit While
 			End If
-			e.Graphics.DrawString(_lines(_nextLine), Font, Brushes.Black, New RectangleF(kBounds.Left, kTop, kBounds.Width, kHeight))
+			e.Graphics.DrawString(_lines(_nextLine), Font, Brushes.Black, New RectangleF(kBounds.Left, kTop, kBounds.Width, kHeight), kFormat)
 			kTop += kHeight
 			_nextLine += 1
 		End While
@@ -36,6 +38,8 @@ Public Partial Class PrintForm
 	
 	Private Sub printButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles printButton.Click
 		If printDialog.ShowDialog() = DialogResult.OK Then
+			' Mono's preview leaves a controller on the document that only draws the preview again.
+			printDocument.PrintController = New PrintControllerWithStatusDialog(New StandardPrintController())
 			printDocument.Print()
 		End If
 	End Sub
