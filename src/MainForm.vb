@@ -110,11 +110,13 @@ Public Partial Class MainForm
 	Private Sub emailListButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles emailListButton.Click
 		Dim kEmailForm = New SendMailForm(_list)
 		kEmailForm.ShowDialog()
+		kEmailForm.Dispose()
 	End Sub
 	
 	Private Sub printListButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles printListButton.Click
 		Dim kPrintForm = New PrintForm(_list)
 		kPrintForm.ShowDialog()
+		kPrintForm.Dispose()
 	End Sub
 	
 	Private Sub dataGridView_SelectionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles dataGridView.SelectionChanged

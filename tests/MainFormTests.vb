@@ -27,14 +27,14 @@ Public Class MainFormTests
 		Return CType(form.GetType().GetField("_" & name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form), T)
 	End Function
 	
-	' Runs the action and closes the message box it opens; returns the box's caption, or Nothing.
-	Friend Shared Function CloseMessageBox(ByVal action As Action) As String
-		Dim kCaption As String = Nothing
+	' Runs the action and closes the form of the named type that it opens; returns that form, or Nothing.
+	Friend Shared Function CloseForm(ByVal typeName As String, ByVal action As Action) As Form
+		Dim kClosed As Form = Nothing
 		Dim kTimer = New Timer With {.Interval = 200}
 		AddHandler kTimer.Tick, Sub()
 			For Each kForm As Form In Application.OpenForms
-				If kForm.GetType().Name = "MessageBoxForm" Then
-					kCaption = kForm.Text
+				If kForm.GetType().Name = typeName Then
+					kClosed = kForm
 					kForm.Close()
 					Exit For
 				End If
@@ -43,7 +43,7 @@ Public Class MainFormTests
 		kTimer.Start()
 		action()
 		kTimer.Dispose()
-		Return kCaption
+		Return kClosed
 	End Function
 	
 	Private ReadOnly Property Grid As DataGridView
@@ -105,7 +105,13 @@ Public Class MainFormTests
 		Next
 		Assert.Equal("http://localhost/kite", File.ReadAllText(kOpened).Trim())
 		Find(Of TextBox)(_form, "urlTextBox").Text = "not a url"
-		Assert.Equal("Error", CloseMessageBox(Sub() Find(Of Button)(_form, "goButton").PerformClick()))
+		Assert.Equal("Error", CloseForm("MessageBoxForm", Sub() Find(Of Button)(_form, "goButton").PerformClick()).Text)
+	End Sub
+	
+	<Fact>
+	Public Sub EmailListAndPrintListDisposeTheirDialogsWhenClosed()
+		Assert.True(CloseForm("SendMailForm", Sub() Find(Of Button)(_form, "emailListButton").PerformClick()).IsDisposed)
+		Assert.True(CloseForm("PrintForm", Sub() Find(Of Button)(_form, "printListButton").PerformClick()).IsDisposed)
 	End Sub
 	
 	<Fact>

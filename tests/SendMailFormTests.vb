@@ -41,7 +41,7 @@ Public Class SendMailFormTests
 	<Fact>
 	Public Sub AMalformedAddressShowsAnErrorAndTheDialogStays()
 		Dim kForm As SendMailForm = Nothing
-		Assert.Equal("Error", MainFormTests.CloseMessageBox(Sub() kForm = Send("not an address")))
+		Assert.Equal("Error", MainFormTests.CloseForm("MessageBoxForm", Sub() kForm = Send("not an address")).Text)
 		Assert.False(kForm.IsDisposed)
 		kForm.Dispose()
 	End Sub
